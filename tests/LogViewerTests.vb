@@ -1,14 +1,37 @@
 Public Class LogViewerTests
 
+    ' Opens the Log Viewer for a .map in a folder of its own, with the given log beside it.
+    Private Function OpenLog(ByVal mapName As String, ByVal log As String) As String
+        Dim map As String = Ui.TempFile(Path.Combine("x.maps", mapName), "{}")
+        File.WriteAllText(Path.ChangeExtension(map, ".log"), log)
+        Forms.frmMain.tbMAPloc.Text = map
+        Forms.frmMain.miLogViewer.PerformClick()
+        Return Path.ChangeExtension(map, ".log")
+    End Function
+
     <Fact>
-    Sub ShowsTheLogBesideTheMap()
+    Sub ShowsTheLogBesideAnUpperCaseMap()
         Ui.Run(Sub()
-                   Dim map As String = Ui.TempFile("room.map", "{}")
-                   File.WriteAllText(Path.ChangeExtension(map, ".log"), "hlcsg: done" & vbLf)
-                   Forms.frmMain.tbMAPloc.Text = map
-                   Forms.frmMain.miLogViewer.PerformClick()
+                   Dim log As String = OpenLog("TEST.MAP", "hlcsg: done" & vbLf)
                    Assert.Equal("hlcsg: done" & vbLf, Forms.frmLog.rtbLogFile.Text)
-                   Forms.frmLog.Close()
+                   Assert.Equal("Log Viewer - " & log, Forms.frmLog.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub ShowsNonAsciiTextAsWritten()
+        Ui.Run(Sub()
+                   OpenLog("room.map", "café")
+                   Assert.Equal("café", Forms.frmLog.rtbLogFile.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub CopyPutsTheWholeLogOnTheClipboard()
+        Ui.Run(Sub()
+                   OpenLog("room.map", "line one" & vbLf & "line two")
+                   Forms.frmLog.miCopy.PerformClick()
+                   Assert.Equal("line one" & vbLf & "line two", Clipboard.GetText())
                End Sub)
     End Sub
 End Class

@@ -26,8 +26,9 @@ Module Ui
                                      End Try
                                  End Sub)
         thread.SetApartmentState(ApartmentState.STA)
+        thread.IsBackground = True
         thread.Start()
-        thread.Join()
+        If Not thread.Join(TimeSpan.FromSeconds(30)) Then Throw New TimeoutException("A window is still waiting for a person.")
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
@@ -48,9 +49,8 @@ Module Ui
     End Function
 
     Function TempFile(ByVal name As String, ByVal text As String) As String
-        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Directory.CreateDirectory(folder)
-        Dim file As String = Path.Combine(folder, name)
+        Dim file As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName(), name)
+        Directory.CreateDirectory(Path.GetDirectoryName(file))
         IO.File.WriteAllText(file, text)
         Return file
     End Function
