@@ -21,11 +21,11 @@ Public Class frmMap
 
     Private Sub mi2SaveAs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mi2SaveAs.Click
         If sfdMapFile.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' CreateText overwrites any existing file, and WriteLine adds a line break after the
-            ' text, so the saved file ends one newline longer than the editor contents.
+            ' CreateText overwrites any existing file (the save dialog asks first), and Write
+            ' writes exactly the editor contents.
             Dim StrmOut As IO.StreamWriter = IO.File.CreateText(sfdMapFile.FileName)
             ' Write the .map file contents.
-            StrmOut.WriteLine(rtbMapCont.Text)
+            StrmOut.Write(rtbMapCont.Text)
             ' Close the stream, all tasks completed.
             StrmOut.Close()
         End If

@@ -13,6 +13,21 @@ Public Class MapViewerTests
     End Sub
 
     <Fact>
+    Sub SaveAsWritesExactlyTheEditorText()
+        Ui.Run(Sub()
+                   Forms.frmMain.tbMAPloc.Text = Ui.TempFile("room.map", "{" & vbLf & "}")
+                   Forms.frmMain.miMapViewer.PerformClick()
+                   Dim saved As String = Path.ChangeExtension(Forms.frmMain.tbMAPloc.Text, ".copy.map")
+                   Forms.frmMap.sfdMapFile.FileName = saved
+                   Using Ui.AnswerDialogs()
+                       Forms.frmMap.mi2SaveAs.PerformClick()
+                   End Using
+                   Assert.Equal(Forms.frmMap.rtbMapCont.Text, File.ReadAllText(saved))
+                   Forms.frmMap.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub NoFileShowsTheErrorAndCloses()
         Ui.Run(Sub()
                    Dim viewer As Form = Forms.frmMap
