@@ -3,10 +3,11 @@ Public Class LogViewerTests
     ' Opens the Log Viewer for a .map in a folder of its own, with the given log beside it.
     Private Function OpenLog(ByVal mapName As String, ByVal log As String) As String
         Dim map As String = Ui.TempFile(Path.Combine("x.maps", mapName), "{}")
-        File.WriteAllText(Path.ChangeExtension(map, ".log"), log)
+        Dim logFile As String = Path.ChangeExtension(map, ".log")
+        File.WriteAllText(logFile, log)
         Forms.frmMain.tbMAPloc.Text = map
         Forms.frmMain.miLogViewer.PerformClick()
-        Return Path.ChangeExtension(map, ".log")
+        Return logFile
     End Function
 
     <Fact>
