@@ -10,6 +10,7 @@ Public Class frmLog
             strLogFileName = Path.ChangeExtension(frmMain.tbMAPloc.Text, ".log")
             Dim sr As StreamReader = New StreamReader(strLogFileName, [Default], True)
             rtbLogFile.Text = sr.ReadToEnd
+            sr.Close()
         Catch ex As Exception
             MsgBox("Unable to load logfile." & vbCr & "Logfile may not exist, or wrong folder specified. Check your settings.", MsgBoxStyle.Critical, "Unable to load logfile")
             Close()
