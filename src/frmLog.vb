@@ -18,7 +18,7 @@ Public Class frmLog
         Text = "Log Viewer - " & Path.ChangeExtension(frmMain.tbMAPloc.Text, ".log")
     End Sub
 
-    Private Sub mi3Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miClose.Click
+    Private Sub miClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miClose.Click
         Close()
     End Sub
 
