@@ -10,7 +10,7 @@ Public Class frmMap
             rtbMapCont.Text = srStream.ReadToEnd
             srStream.Close()
         Catch ex As Exception
-            MsgBox("Unable to load the specified .map file." & Chr(13) & _
+            MsgBox("Unable to load the specified .map file." & vbCr & _
                 "The file may not exist, or wrong folder specified. Check your settings.", _
                 MsgBoxStyle.Critical, "Unable to load the specified .map file")
             Me.Close()
